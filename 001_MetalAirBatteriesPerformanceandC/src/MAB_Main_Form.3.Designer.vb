@@ -1,0 +1,53 @@
+Partial Class MAB_Main_Form
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ExitToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents AboutMABCAPEToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents NumUD_NumElectrons As NumericUpDown
+    Friend WithEvents Label62 As Label
+    Friend WithEvents tb_celltotalmass As TextBox
+    Friend WithEvents tb_celladditionalmass As TextBox
+    Friend WithEvents tb_cellframemass As TextBox
+    Friend WithEvents tb_cellmembranemass As TextBox
+    Friend WithEvents tb_cellelectrolytemass As TextBox
+    Friend WithEvents tb_cellcathodemass As TextBox
+    Friend WithEvents tb_celltotalcost As TextBox
+    Friend WithEvents tb_cellfabricationcost As TextBox
+    Friend WithEvents tb_celladditionalcost As TextBox
+    Friend WithEvents tb_cellframecost As TextBox
+    Friend WithEvents tb_cellmembranecost As TextBox
+    Friend WithEvents tb_cellelectrolytecost As TextBox
+    Friend WithEvents tb_cellcathodecost As TextBox
+    Friend WithEvents tb_cellanodecost As TextBox
+    Friend WithEvents tb_cellanodemass As TextBox
+    Friend WithEvents Label59 As Label
+    Friend WithEvents Label60 As Label
+    Friend WithEvents Label61 As Label
+    Friend WithEvents Label63 As Label
+    Friend WithEvents Label64 As Label
+    Friend WithEvents Label65 As Label
+    Friend WithEvents Label66 As Label
+    Friend WithEvents Label67 As Label
+    Friend WithEvents Label68 As Label
+    Friend WithEvents Label69 As Label
+    Friend WithEvents SFD_1 As SaveFileDialog
+    Friend WithEvents OFD_1 As OpenFileDialog
+    Friend WithEvents NumUD_SaturationLimit As NumericUpDown
+    Friend WithEvents Label70 As Label
+    Friend WithEvents tb_cellVolume As TextBox
+    Friend WithEvents Label71 As Label
+    Friend WithEvents Label72 As Label
+    Friend WithEvents NumUD_CurrentCollectorThickness As NumericUpDown
+    Friend WithEvents NumUD_CurrentCollectorCostperkg As NumericUpDown
+    Friend WithEvents Label73 As Label
+    Friend WithEvents NumUD_CurrentCollectorDensity As NumericUpDown
+    Friend WithEvents Label74 As Label
+    Friend WithEvents tb_packcurrentcollectorcost As TextBox
+    Friend WithEvents tb_packcurrentcollectormass As TextBox
+    Friend WithEvents Label75 As Label
+    Friend WithEvents tb_cellcurrentcollectorcost As TextBox
+    Friend WithEvents tb_CellcurrentCollectorMass As TextBox
+    Friend WithEvents Label76 As Label
+End Class
