@@ -29,11 +29,15 @@ Friend NotInheritable Class Ui
         Answers.Enqueue(answerWith)
     End Sub
 
-    ''' <summary>Queues the file dialog's answer: type the name and press its Open or Save button.</summary>
-    Public Sub AnswerFile(fileName As String)
+    ''' <summary>
+    ''' Queues the file dialog's answer: type the name and press its Open or Save button; then runs
+    ''' afterPress, before the program goes on.
+    ''' </summary>
+    Public Sub AnswerFile(fileName As String, Optional afterPress As Action = Nothing)
         Answer(Sub(dialog)
-                   All(dialog).OfType(Of ComboBox).First().Text = fileName
+                   All(dialog).OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
                    All(dialog).OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Open" OrElse b.Text.Replace("&", "") = "Save").PerformClick()
+                   afterPress?.Invoke()
                End Sub)
     End Sub
 
