@@ -294,6 +294,7 @@ namespace Metal_Air_Batteries___Performance_and_Cost_Estimation
             CB_Vehicle.Name = "CB_Vehicle";
             CB_Vehicle.Size = new Size(216, 37);
             CB_Vehicle.TabIndex = 5;
+            CB_Vehicle.SelectedIndexChanged += CB_Vehicle_SelectedIndexChanged;
             // 
             // GroupBox1
             // 
@@ -328,6 +329,7 @@ namespace Metal_Air_Batteries___Performance_and_Cost_Estimation
             RB_PackPower.TabStop = true;
             RB_PackPower.Text = "Pack Power";
             RB_PackPower.UseVisualStyleBackColor = true;
+            RB_PackPower.CheckedChanged += RB_PackPower_CheckedChanged;
             // 
             // Label15
             // 
@@ -530,6 +532,7 @@ namespace Metal_Air_Batteries___Performance_and_Cost_Estimation
             CB_Anode_Material.Name = "CB_Anode_Material";
             CB_Anode_Material.Size = new Size(121, 37);
             CB_Anode_Material.TabIndex = 6;
+            CB_Anode_Material.SelectedIndexChanged += CB_Anode_Material_SelectedIndexChanged;
             // 
             // Label4
             // 
@@ -1906,6 +1909,7 @@ namespace Metal_Air_Batteries___Performance_and_Cost_Estimation
             BtnCalculate.TabIndex = 2;
             BtnCalculate.Text = "Calculate";
             BtnCalculate.UseVisualStyleBackColor = true;
+            BtnCalculate.Click += BtnCalculate_Click;
             // 
             // MenuStrip1
             // 
@@ -1947,6 +1951,7 @@ namespace Metal_Air_Batteries___Performance_and_Cost_Estimation
             ExitToolStripMenuItem.Name = "ExitToolStripMenuItem";
             ExitToolStripMenuItem.Size = new Size(158, 34);
             ExitToolStripMenuItem.Text = "E&xit";
+            ExitToolStripMenuItem.Click += ExitToolStripMenuItem_Click;
             // 
             // HelpToolStripMenuItem
             // 
@@ -1960,12 +1965,14 @@ namespace Metal_Air_Batteries___Performance_and_Cost_Estimation
             HelpToolStripMenuItem1.Name = "HelpToolStripMenuItem1";
             HelpToolStripMenuItem1.Size = new Size(253, 34);
             HelpToolStripMenuItem1.Text = "&Help";
+            HelpToolStripMenuItem1.Click += HelpToolStripMenuItem1_Click;
             // 
             // AboutMABCAPEToolStripMenuItem
             // 
             AboutMABCAPEToolStripMenuItem.Name = "AboutMABCAPEToolStripMenuItem";
             AboutMABCAPEToolStripMenuItem.Size = new Size(253, 34);
             AboutMABCAPEToolStripMenuItem.Text = "&About MAB PACE";
+            AboutMABCAPEToolStripMenuItem.Click += AboutMABCAPEToolStripMenuItem_Click;
             // 
             // MAB_Main_Form
             // 
@@ -2060,5 +2067,181 @@ namespace Metal_Air_Batteries___Performance_and_Cost_Estimation
             ResumeLayout(false);
             PerformLayout();
         }
+
+        private System.ComponentModel.IContainer components = null;
+        internal TabControl TC_Main;
+        internal TabPage TP_TargetSpec;
+        internal PictureBox PictureBox1;
+        internal ComboBox CB_Vehicle;
+        internal GroupBox GroupBox1;
+        internal RadioButton RB_PackEnergy;
+        internal RadioButton RB_PackPower;
+        internal Label Label15;
+        internal Label Label28;
+        internal Label Label14;
+        internal NumericUpDown NumUD_Capacity;
+        internal NumericUpDown NumUD_Power;
+        internal Label Label2;
+        internal Label Label1;
+        internal TabPage TP_CellDesign;
+        internal Label Label13;
+        internal Panel Panel3;
+        internal NumericUpDown NumUD_CurrentDensity;
+        internal NumericUpDown NumUD_Anode_SelfCorrosionLoss;
+        internal NumericUpDown NumUD_Anode_Utilization_Efficiency;
+        internal Label Label18;
+        internal NumericUpDown NumUD_CellPotential;
+        internal Label Label17;
+        internal Label Label7;
+        internal Label Label8;
+        internal ComboBox CB_Anode_Material;
+        internal Label Label4;
+        internal Label Label12;
+        internal Label Label3;
+        internal Panel Panel2;
+        internal Label Label33;
+        internal Label Label11;
+        internal Label Label10;
+        internal Label Label9;
+        internal NumericUpDown NumUD_ElectrolyteThickness;
+        internal NumericUpDown NumUD_Membrane_Thickness;
+        internal NumericUpDown NumUD_Cathode_Thickness;
+        internal NumericUpDown NumUD_Anode_Thickness;
+        internal Panel Panel1;
+        internal NumericUpDown NumUD_Width;
+        internal Label Label6;
+        internal NumericUpDown NumUD_Height;
+        internal Label Label5;
+        internal TabPage TP_Frame;
+        internal Label Label32;
+        internal Label Label31;
+        internal Panel Panel6;
+        internal NumericUpDown NumUD_AirGap;
+        internal Label Label24;
+        internal Panel Panel7;
+        internal NumericUpDown NumUD_AdditionalVolume;
+        internal Label Label30;
+        internal NumericUpDown NumUD_AdditionalMass;
+        internal Label Label29;
+        internal Panel Panel5;
+        internal NumericUpDown NumUD_EndPlateThickness;
+        internal Label Label27;
+        internal Panel Panel4;
+        internal Label Label25;
+        internal Label Label26;
+        internal NumericUpDown NumUD_SideFrameExtensionWidth;
+        internal NumericUpDown NumUD_SideFrameExtensionHeight;
+        internal TabPage TabPage1;
+        internal Panel Panel8;
+        internal Label Label57;
+        internal Label Label56;
+        internal Label Label55;
+        internal Label Label50;
+        internal NumericUpDown NumUD_FabricationCost;
+        internal NumericUpDown NumUD_AdditionalComponentCost;
+        internal GroupBox GroupBox3;
+        internal NumericUpDown NumUD_FrameCostperkg;
+        internal NumericUpDown NumUD_MembraneCostpercm2;
+        internal NumericUpDown NumUD_ElectrolyteCostperkg;
+        internal NumericUpDown NumUD_CathodeCostpercm2;
+        internal NumericUpDown NumUD_AnodeCostperkg;
+        internal Label Label36;
+        internal Label Label37;
+        internal Label Label42;
+        internal Label Label43;
+        internal Label Label44;
+        internal GroupBox GroupBox6;
+        internal NumericUpDown NumUD_FrameDensity;
+        internal NumericUpDown NumUD_MembraneDensity;
+        internal NumericUpDown NumUD_ElectrolyteDensity;
+        internal NumericUpDown NumUD_CathodeDensity;
+        internal NumericUpDown NumUD_AnodeDensity;
+        internal Label Label41;
+        internal Label Label35;
+        internal Label Label40;
+        internal Label Label38;
+        internal Label Label39;
+        internal GroupBox GroupBox2;
+        internal NumericUpDown NumUD_NumElectrons;
+        internal NumericUpDown NumUD_AnodeAtomicWt;
+        internal Label Label62;
+        internal Label Label34;
+        internal GroupBox GB_Results;
+        internal TabControl TabControl1;
+        internal TabPage TabPage2;
+        internal TextBox tb_packcost;
+        internal TextBox tb_packenergy;
+        internal TextBox tb_packpower;
+        internal TextBox tb_packvol;
+        internal TextBox tb_packmass;
+        internal Label Label23;
+        internal Label Label19;
+        internal Label Label20;
+        internal Label Label22;
+        internal Label Label21;
+        internal TabPage TabPage3;
+        internal TextBox tb_packtotalmass;
+        internal TextBox tb_packadditionalmass;
+        internal TextBox tb_packframemass;
+        internal TextBox tb_packmembranemass;
+        internal TextBox tb_packelectrolytemass;
+        internal TextBox tb_packcathodemass;
+        internal TextBox tb_packtotalcost;
+        internal TextBox tb_packfabricationcost;
+        internal TextBox tb_packadditionalcost;
+        internal TextBox tb_packframecost;
+        internal TextBox tb_packmembranecost;
+        internal TextBox tb_packelectrolytecost;
+        internal TextBox tb_packcathodecost;
+        internal TextBox tb_numcellsinpack;
+        internal TextBox tb_packanodecost;
+        internal TextBox tb_packanodemass;
+        internal Label Label58;
+        internal Label Label52;
+        internal Label Label51;
+        internal Label Label49;
+        internal Label Label48;
+        internal Label Label47;
+        internal Label Label46;
+        internal Label Label45;
+        internal Label Label54;
+        internal Label Label53;
+        internal Label Label16;
+        internal TabPage TabPage4;
+        internal TextBox tb_celltotalmass;
+        internal TextBox tb_celladditionalmass;
+        internal TextBox tb_cellframemass;
+        internal TextBox tb_cellmembranemass;
+        internal TextBox tb_cellelectrolytemass;
+        internal TextBox tb_cellcathodemass;
+        internal TextBox tb_celltotalcost;
+        internal TextBox tb_cellfabricationcost;
+        internal TextBox tb_celladditionalcost;
+        internal TextBox tb_cellframecost;
+        internal TextBox tb_cellmembranecost;
+        internal TextBox tb_cellelectrolytecost;
+        internal TextBox tb_cellcathodecost;
+        internal TextBox tb_cellanodecost;
+        internal TextBox tb_cellanodemass;
+        internal Label Label59;
+        internal Label Label60;
+        internal Label Label61;
+        internal Label Label63;
+        internal Label Label64;
+        internal Label Label65;
+        internal Label Label66;
+        internal Label Label67;
+        internal Label Label68;
+        internal Label Label69;
+        internal Button BtnCalculate;
+        internal MenuStrip MenuStrip1;
+        internal ToolStripMenuItem FileToolStripMenuItem;
+        internal ToolStripMenuItem LoadToolStripMenuItem;
+        internal ToolStripMenuItem SaveToolStripMenuItem;
+        internal ToolStripSeparator ToolStripSeparator1;
+        internal ToolStripMenuItem ExitToolStripMenuItem;
+        internal ToolStripMenuItem HelpToolStripMenuItem;
+        internal ToolStripMenuItem HelpToolStripMenuItem1;
+        internal ToolStripMenuItem AboutMABCAPEToolStripMenuItem;
     }
 }

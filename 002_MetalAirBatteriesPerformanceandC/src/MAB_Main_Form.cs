@@ -7,6 +7,67 @@ namespace Metal_Air_Batteries___Performance_and_Cost_Estimation
 {
     public partial class MAB_Main_Form : Form
     {
+        #region Private Fields
+
+        private int VehicleType;
+        private int AnodeMaterial;
+        private double AnodeOneSideArea;
+        private double FrameOuterArea;
+        private double FrameActualArea;
+        private double SideFrameThickness;
+        private double EndPlateThickness;
+        private double AnodeCost;
+        private double CathodeCost;
+        private double ElectrolyteCost;
+        private double MembraneCost;
+        private double FrameCost;
+        private double AnodeMass;
+        private double CathodeMass;
+        private double ElectrolyteMass;
+        private double MembraneMass;
+        private double FrameMass;
+        private string ResourceFilePathPrefix;
+        private double AnodeVolume;
+        private double CathodeVolume;
+        private double ElectrolyteVolume;
+        private double MembraneVolume;
+        private double FrameVolume;
+        private double SideFrameVolume;
+        private double EndPlateVolume;
+        private double CellWidth;
+        private double CellHeight;
+        private double CellThickness;
+        private double CellVolume;
+        private double CellMass;
+        private double CellCost;
+        private double CellCurrent;
+        private double CellPower;
+        private double CellCapacity;
+        private double CellEnergy;
+        private double AnodeMassUtilized;
+        private double AnodeMolesUtilized;
+        private double VolumetricPowerDensity;
+        private double GravimetricPowerDensity;
+        private double VolumetricEnergyDensity;
+        private double GravimetricEnergyDensity;
+        private double NumCellsPerPack;
+        private double FinalPackMass;
+        private double FinalPackVolume;
+        private double FinalPackPower;
+        private double FinalPackEnergy;
+        private double FinalPackCost;
+        private double SideFrameHeight;
+        private double SideFrameWidth;
+        private int NumCathodes;
+        private int NumMembranes;
+        private int NumElectrolyte;
+        private int NumEndPlates;
+        private double TotalAnodeConsumedMoles;
+        private string WarningText;
+        private double ZnOSaturation;
+
+        #endregion Private Fields
+
         #region Public Constructors
 
         public MAB_Main_Form()

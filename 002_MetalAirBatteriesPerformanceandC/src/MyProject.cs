@@ -1,0 +1,24 @@
+namespace Metal_Air_Batteries___Performance_and_Cost_Estimation.My
+{
+    /// <summary>
+    /// What the conversion from VB left calls on: My.MyProject.Forms hands out one instance of a
+    /// form, made anew once the last one was closed.
+    /// </summary>
+    internal static class MyProject
+    {
+        internal static class Forms
+        {
+            private static global::Metal_Air_Batteries___Performance_and_Cost_Estimation.AboutBoxMAB_PACE aboutBox;
+
+            internal static global::Metal_Air_Batteries___Performance_and_Cost_Estimation.AboutBoxMAB_PACE AboutBoxMAB_PACE
+            {
+                get
+                {
+                    if (aboutBox == null || aboutBox.IsDisposed)
+                        aboutBox = new global::Metal_Air_Batteries___Performance_and_Cost_Estimation.AboutBoxMAB_PACE();
+                    return aboutBox;
+                }
+            }
+        }
+    }
+}
