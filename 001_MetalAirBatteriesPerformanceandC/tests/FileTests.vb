@@ -25,9 +25,7 @@ Public Class FileTests
     End Function
 
     Private Shared Function Inputs(f As MAB_Main_Form) As Decimal()
-        Return f.Controls.Find("TC_Main", False)(0).Controls.Cast(Of Control).SelectMany(Function(page) page.Controls.Cast(Of Control)) _
-            .SelectMany(Function(c) c.Controls.Cast(Of Control).Concat({c})).OfType(Of NumericUpDown).OrderBy(Function(n) n.Name) _
-            .Select(Function(n) n.Value).ToArray()
+        Return Ui.All(f.TC_Main).OfType(Of NumericUpDown).OrderBy(Function(n) n.Name).Select(Function(n) n.Value).ToArray()
     End Function
 
     <Fact>

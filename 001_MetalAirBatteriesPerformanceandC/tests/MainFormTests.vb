@@ -20,6 +20,11 @@ Public Class MainFormTests
         Next
     End Sub
 
+    ''' <summary>Density, atomic weight and electrons of the anode.</summary>
+    Private Shared Function Anode(f As MAB_Main_Form) As Decimal()
+        Return {f.NumUD_AnodeDensity.Value, f.NumUD_AnodeAtomicWt.Value, f.NumUD_NumElectrons.Value}
+    End Function
+
     Private Shared Sub AssertShown(ui As Ui, expected As String)
         For Each pair In expected.Split(" "c)
             Dim nameValue = pair.Split("="c)
@@ -35,7 +40,7 @@ Public Class MainFormTests
             Assert.Equal({90D, 30D}, {f.NumUD_Power.Value, f.NumUD_Energy.Value})
             Assert.False(f.NumUD_Power.Enabled Or f.NumUD_Energy.Enabled)
             Assert.Equal("Zn", f.CB_Anode_Material.Text)
-            Assert.Equal({7.13D, 65.38D, 2D}, {f.NumUD_AnodeDensity.Value, f.NumUD_AnodeAtomicWt.Value, f.NumUD_NumElectrons.Value})
+            Assert.Equal({7.13D, 65.38D, 2D}, Anode(f))
             Assert.False(f.NumUD_AnodeDensity.Enabled Or f.NumUD_AnodeAtomicWt.Enabled Or f.NumUD_NumElectrons.Enabled)
             Assert.True(f.RB_PackPower.Checked)
             Assert.False(f.SaveToolStripMenuItem.Enabled)
@@ -59,9 +64,9 @@ Public Class MainFormTests
         Using ui As New Ui()
             Dim f = ui.Form
             f.CB_Anode_Material.SelectedIndex = 0
-            Assert.Equal({2.7D, 26.98D, 3D}, {f.NumUD_AnodeDensity.Value, f.NumUD_AnodeAtomicWt.Value, f.NumUD_NumElectrons.Value})
+            Assert.Equal({2.7D, 26.98D, 3D}, Anode(f))
             f.CB_Anode_Material.SelectedIndex = 3
-            Assert.Equal({1.74D, 24.31D, 2D}, {f.NumUD_AnodeDensity.Value, f.NumUD_AnodeAtomicWt.Value, f.NumUD_NumElectrons.Value})
+            Assert.Equal({1.74D, 24.31D, 2D}, Anode(f))
             Assert.False(f.NumUD_AnodeDensity.Enabled Or f.NumUD_AnodeAtomicWt.Enabled Or f.NumUD_NumElectrons.Enabled)
         End Using
     End Sub

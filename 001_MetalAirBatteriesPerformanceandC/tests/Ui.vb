@@ -41,7 +41,8 @@ Friend NotInheritable Class Ui
                End Sub)
     End Sub
 
-    Private Shared Function All(parent As Control) As IEnumerable(Of Control)
+    ''' <summary>Every control below parent, at any depth.</summary>
+    Friend Shared Function All(parent As Control) As IEnumerable(Of Control)
         Return parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(All(c)))
     End Function
 
