@@ -49,7 +49,6 @@ Partial Class AboutBoxMAB_PACE
         '
         'OKButton
         '
-        OKButton.DialogResult = DialogResult.Cancel
         OKButton.Location = New Point(337, 200)
         OKButton.Name = "OKButton"
         OKButton.Size = New Size(75, 28)
