@@ -288,8 +288,9 @@ Partial Public Class MAB_Main_Form
         tb_cellVolume.Text = Math.Round(CellVolume).ToString
 
         ' Unlike AnodeMassUtilized, this leaves out the self-corrosion factor, so the check uses
-        ' the full utilized anode mass.
-        TotalAnodeConsumedMoles = ((AnodeMass * (NumUD_Anode_Utilization_Efficiency.Value / 100)) / NumUD_AnodeAtomicWt.Value)
+        ' the full utilized anode mass. Its moles per litre of the cell's electrolyte (cm3 / 1000)
+        ' give the metal ion concentration in M.
+        TotalAnodeConsumedMoles = ((AnodeMass * (NumUD_Anode_Utilization_Efficiency.Value / 100)) / NumUD_AnodeAtomicWt.Value) / (ElectrolyteVolume / 1000)
 
         ' The warning comes after all results are shown and does not stop them or the enabling of
         ' Save.

@@ -39,7 +39,7 @@ Public Class FileTests
         Dim rows = File.ReadAllLines(saved)
         Assert.Equal(80, rows.Length)
         Assert.Equal({"Vehicle,2", "PackPower(kW),10", "PackEnergy(kWh),5", "Match_Power_Energy,1", "AnodeMaterial,5", "Width(cm),100"}, rows.Take(6))
-        Assert.Equal({"SaturationLimit(M),1", "CostAnode(Rs/kg),250"}, rows.Skip(28).Take(2))
+        Assert.Equal({"SaturationLimit(M),25", "CostAnode(Rs/kg),250"}, rows.Skip(28).Take(2))
         Assert.Equal({"FabricationCost(Rs/cell),100", "TotalPackMass(kg),16.5"}, rows.Skip(35).Take(2))
         Assert.Equal({"#ofcellsinapack,94", "CellVolume(cm3),131", "CurrentCollectorThickness(mm),0.2"}, {rows(41), rows(72), rows(73)})
         Assert.Equal({"DensityCurrentCollector(g/cm3),8.9", "CostCurrentCollector(Rs/kg),1000", "TotalCurrentCollectorMass(kg),1.7"}, rows.Skip(74).Take(3))

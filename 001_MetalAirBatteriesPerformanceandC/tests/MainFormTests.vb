@@ -12,7 +12,7 @@ Public Class MainFormTests
                           ("NumUD_SideFrameExtensionWidth", 5D), ("NumUD_SideFrameExtensionHeight", 5D), ("NumUD_EndPlateThickness", 2D),
                           ("NumUD_AdditionalMass", 10D), ("NumUD_AdditionalVolume", 5D), ("NumUD_AirGap", 1D),
                           ("NumUD_CathodeDensity", 0.5D), ("NumUD_MembraneDensity", 0.5D), ("NumUD_ElectrolyteDensity", 1.26D),
-                          ("NumUD_FrameDensity", 0.92D), ("NumUD_CurrentCollectorDensity", 8.9D), ("NumUD_SaturationLimit", 1D),
+                          ("NumUD_FrameDensity", 0.92D), ("NumUD_CurrentCollectorDensity", 8.9D), ("NumUD_SaturationLimit", 25D),
                           ("NumUD_AnodeCostperkg", 250D), ("NumUD_CathodeCostpercm2", 2D), ("NumUD_MembraneCostpercm2", 1D),
                           ("NumUD_ElectrolyteCostperkg", 100D), ("NumUD_FrameCostperkg", 250D), ("NumUD_CurrentCollectorCostperkg", 1000D),
                           ("NumUD_AdditionalComponentCost", 5D), ("NumUD_FabricationCost", 100D)}
@@ -103,20 +103,20 @@ Public Class MainFormTests
         End Using
     End Sub
 
-    ''' <summary>0.8 x 71.3 g / 65.38 g/mol = 0.87 M of metal ions at full discharge.</summary>
+    ''' <summary>0.8 x 71.3 g / 65.38 g/mol = 0.87 mol in 40 cm3 of electrolyte: 21.81 M of metal ions at full discharge.</summary>
     <Fact>
     Public Sub SaturationWarningOnlyAboveTheLimit()
         Using ui As New Ui()
             EnterInputs(ui)
-            ui.SetValue("NumUD_SaturationLimit", 0.9D)
+            ui.SetValue("NumUD_SaturationLimit", 22D)
             ui.Form.BtnCalculate.PerformClick()
             Assert.Empty(ui.Boxes)
 
-            ui.SetValue("NumUD_SaturationLimit", 0.8D)
+            ui.SetValue("NumUD_SaturationLimit", 21.8D)
             ui.Form.BtnCalculate.PerformClick()
             Dim warning = Assert.Single(ui.Boxes)
-            Assert.Contains("Metal Ion Concentration at full discharge is 0.87 M", warning)
-            Assert.Contains("saturation limit 0.8", warning)
+            Assert.Contains("Metal Ion Concentration at full discharge is 21.81 M", warning)
+            Assert.Contains("saturation limit 21.8", warning)
             Assert.Equal("417", ui.Form.tb_numcellsinpack.Text)
         End Using
     End Sub
