@@ -260,8 +260,8 @@ namespace Metal_Air_Batteries___Performance_and_Cost_Estimation
             this.tb_celltotalmass.Text = Math.Round(this.CellMass).ToString();
             this.tb_celltotalcost.Text = Math.Round(this.CellCost).ToString();
 
-            // Check for ZnO saturation
-            this.TotalAnodeConsumedMoles = AnodeMass * Convert.ToDouble(NumUD_Anode_Utilization_Efficiency.Value / 100m) / Convert.ToDouble(NumUD_AnodeAtomicWt.Value);
+            // Check for ZnO saturation: moles per litre of the cell's electrolyte (cm3 / 1000)
+            this.TotalAnodeConsumedMoles = AnodeMass * Convert.ToDouble(NumUD_Anode_Utilization_Efficiency.Value / 100m) / Convert.ToDouble(NumUD_AnodeAtomicWt.Value) / (this.ElectrolyteVolume / 1000);
             if (TotalAnodeConsumedMoles > this.ZnOSaturation)
             {
                 // The 0.5 M in the message text is fixed and does not follow ZnOSaturation if that

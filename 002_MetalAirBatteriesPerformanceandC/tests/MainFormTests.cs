@@ -80,7 +80,7 @@ namespace Metal_Air_Batteries___Performance_and_Cost_Estimation
         /// 6.2 mm stack and two 2 mm end plates: 21 x 0.62 + 2 x 21 x 0.2 = 21.42 cm3, 19.71 g. Cell
         /// 157.41 g, 11 x 11 x 1.02 + 5 = 128.42 cm3, 732.79 Rs, 24 W (100 mA/cm2 x 200 cm2 x 1.2 V),
         /// 26.66 Wh (71.3 x 0.4 x 0.95 / 65.38 mol x 2 x 96485 / 3600 Ah x 1.2 V). 10 kW / 24 W gives
-        /// 417 cells; 5 kWh / 26.66 Wh gives 188.
+        /// 417 cells; 5 kWh / 26.66 Wh gives 188. 0.44 mol of ZnO in 40 cm3 of electrolyte is 10.91 M.
         /// </summary>
         [Fact]
         public void CalculateSizesTheCellAndThePackByPowerAndByEnergy()
@@ -97,7 +97,7 @@ namespace Metal_Air_Batteries___Performance_and_Cost_Estimation
                     "tb_packcathodecost=1.67 tb_packelectrolytemass=21 tb_packelectrolytecost=0.02 tb_packmembranemass=0.42 " +
                     "tb_packmembranecost=0.83 tb_packframemass=8.2 tb_packframecost=0.02 tb_packadditionalmass=4.2 " +
                     "tb_packadditionalcost=0.02 tb_packfabricationcost=0.42");
-                Assert.Empty(ui.Boxes);
+                Assert.Contains("ZnO Concentration at full discharge is 10.91 M", Assert.Single(ui.Boxes));
 
                 ui.Form.RB_PackEnergy.Checked = true;
                 ui.Form.BtnCalculate.PerformClick();
@@ -106,13 +106,14 @@ namespace Metal_Air_Batteries___Performance_and_Cost_Estimation
             }
         }
 
-        /// <summary>71.3 g x 40 % / 65.38 g/mol = 0.44 M of ZnO; at 80 % it is 0.87 M, above the fixed 0.5 M.</summary>
+        /// <summary>A 0.04 mm anode: 2.852 g x 40 % / 65.38 g/mol in 40 cm3 of electrolyte = 0.44 M of ZnO; at 80 % it is 0.87 M, above the fixed 0.5 M.</summary>
         [Fact]
         public void ZnOWarningOnlyAboveHalfMolar()
         {
             using (var ui = new Ui())
             {
                 EnterInputs(ui);
+                ui.SetValue("NumUD_Anode_Thickness", 0.04m);
                 ui.Form.BtnCalculate.PerformClick();
                 Assert.Empty(ui.Boxes);
 
