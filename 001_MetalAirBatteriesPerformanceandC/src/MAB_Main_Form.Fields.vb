@@ -126,10 +126,10 @@ Partial Public Class MAB_Main_Form
 
 
     ''' <summary>
-    ''' This total persists across runs like the other fields. It only starts from zero if it is
-    ''' reset before it is accumulated.
+    ''' The metal ion concentration at full discharge, in M. It persists across runs like the other
+    ''' fields; each calculation assigns it anew.
     ''' </summary>
-    Dim TotalAnodeConsumedMoles As Double
+    Dim MetalIonConcentration As Double
 
     ''' <summary>
     ''' WarningText starts as Nothing. Appending to it with &amp; treats Nothing as an empty string,

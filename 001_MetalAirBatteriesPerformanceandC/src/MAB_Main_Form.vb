@@ -290,12 +290,12 @@ Partial Public Class MAB_Main_Form
         ' Unlike AnodeMassUtilized, this leaves out the self-corrosion factor, so the check uses
         ' the full utilized anode mass. Its moles per litre of the cell's electrolyte (cm3 / 1000)
         ' give the metal ion concentration in M.
-        TotalAnodeConsumedMoles = ((AnodeMass * (NumUD_Anode_Utilization_Efficiency.Value / 100)) / NumUD_AnodeAtomicWt.Value) / (ElectrolyteVolume / 1000)
+        MetalIonConcentration = ((AnodeMass * (NumUD_Anode_Utilization_Efficiency.Value / 100)) / NumUD_AnodeAtomicWt.Value) / (ElectrolyteVolume / 1000)
 
         ' The warning comes after all results are shown and does not stop them or the enabling of
         ' Save.
-        If (TotalAnodeConsumedMoles > NumUD_SaturationLimit.Value) Then
-            WarningText = "Warning! Metal Ion Concentration at full discharge is " + (Math.Round(TotalAnodeConsumedMoles * 100) / 100).ToString + " M" + vbCrLf
+        If (MetalIonConcentration > NumUD_SaturationLimit.Value) Then
+            WarningText = "Warning! Metal Ion Concentration at full discharge is " + (Math.Round(MetalIonConcentration * 100) / 100).ToString + " M" + vbCrLf
             WarningText = WarningText & "This is more than the saturation limit " + NumUD_SaturationLimit.Value.ToString + vbCrLf & "Precipitation will occur and Cycle Life will be poor"
             MessageBox.Show(WarningText, "Warning", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End If

@@ -62,7 +62,7 @@ namespace Metal_Air_Batteries___Performance_and_Cost_Estimation
         private int NumMembranes;
         private int NumElectrolyte;
         private int NumEndPlates;
-        private double TotalAnodeConsumedMoles;
+        private double ZnOConcentration;
         private string WarningText;
         private double ZnOSaturation;
 
@@ -113,9 +113,8 @@ namespace Metal_Air_Batteries___Performance_and_Cost_Estimation
             {
                 Process.Start(filepath);
             }
-            catch (Exception exc)
+            catch (Exception exception)
             {
-                var exception = exc;
                 MessageBox.Show("Problem in opening help file " + exception.ToString());
                 MessageBox.Show(filepath);
             }
@@ -261,12 +260,12 @@ namespace Metal_Air_Batteries___Performance_and_Cost_Estimation
             this.tb_celltotalcost.Text = Math.Round(this.CellCost).ToString();
 
             // Check for ZnO saturation: moles per litre of the cell's electrolyte (cm3 / 1000)
-            this.TotalAnodeConsumedMoles = AnodeMass * Convert.ToDouble(NumUD_Anode_Utilization_Efficiency.Value / 100m) / Convert.ToDouble(NumUD_AnodeAtomicWt.Value) / (this.ElectrolyteVolume / 1000);
-            if (TotalAnodeConsumedMoles > this.ZnOSaturation)
+            this.ZnOConcentration = AnodeMass * Convert.ToDouble(NumUD_Anode_Utilization_Efficiency.Value / 100m) / Convert.ToDouble(NumUD_AnodeAtomicWt.Value) / (this.ElectrolyteVolume / 1000);
+            if (ZnOConcentration > this.ZnOSaturation)
             {
                 // The 0.5 M in the message text is fixed and does not follow ZnOSaturation if that
                 // limit is changed.
-                WarningText = "Warning! ZnO Concentration at full discharge is " + (Math.Round(TotalAnodeConsumedMoles * 100) / 100).ToString() + " M" + "\r\n";
+                WarningText = "Warning! ZnO Concentration at full discharge is " + (Math.Round(ZnOConcentration * 100) / 100).ToString() + " M" + "\r\n";
                 WarningText = WarningText + "This is more than ZnO saturation limit (0.5 M)" + "\r\n" + "Precipitation will occur and Cycle Life will be poor";
                 MessageBox.Show(WarningText, "Warning", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
             }
