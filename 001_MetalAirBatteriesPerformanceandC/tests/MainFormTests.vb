@@ -1,4 +1,4 @@
-''' <summary>One test a job of the main window, run through the real form under Xvfb.</summary>
+''' <summary>One test for each task of the main window, run through the real form under Xvfb.</summary>
 Public Class MainFormTests
 
     ''' <summary>Inputs for a cell of 100 x 100 mm with a 0.2 mm current collector; see Calculate.</summary>

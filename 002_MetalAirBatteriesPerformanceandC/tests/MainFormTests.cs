@@ -6,7 +6,7 @@ using Xunit;
 
 namespace Metal_Air_Batteries___Performance_and_Cost_Estimation
 {
-    /// <summary>One test a job of the main window, run through the real form under Xvfb.</summary>
+    /// <summary>One test for each task of the main window, run through the real form under Xvfb.</summary>
     public class MainFormTests
     {
         /// <summary>A Custom vehicle and a zinc cell of 100 x 100 mm; see Calculate.</summary>
