@@ -1,6 +1,4 @@
 Partial Class MAB_Main_Form
-    Inherits System.Windows.Forms.Form
-
     Friend WithEvents ExitToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents HelpToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents HelpToolStripMenuItem1 As ToolStripMenuItem

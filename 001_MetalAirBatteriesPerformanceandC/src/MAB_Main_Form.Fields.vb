@@ -1,7 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class MAB_Main_Form
-    Inherits System.Windows.Forms.Form
-
 #Region "Declarations And Variables"
 
     ' *************************************************************

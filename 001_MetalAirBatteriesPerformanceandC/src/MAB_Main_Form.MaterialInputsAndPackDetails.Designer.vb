@@ -1,6 +1,4 @@
 Partial Class MAB_Main_Form
-    Inherits System.Windows.Forms.Form
-
     Friend WithEvents NumUD_MembraneDensity As NumericUpDown
     Friend WithEvents NumUD_ElectrolyteDensity As NumericUpDown
     Friend WithEvents NumUD_CathodeDensity As NumericUpDown

@@ -1,6 +1,4 @@
 Partial Public Class MAB_Main_Form
-    Inherits System.Windows.Forms.Form
-
     ''' <summary>
     ''' Packs all inputs and results into one flat Double list whose index order is the layout.
     ''' Reordering or inserting entries changes what every later slot means to anything that reads

@@ -1,8 +1,6 @@
 Imports System.IO
 
 Partial Public Class MAB_Main_Form
-    Inherits Form
-
     ''' <summary>
     ''' There is one entry per file row, index 0 to 79. The row order set in WriteParamNameSub is
     ''' the order the loader reads by position.
