@@ -1,8 +1,8 @@
 namespace Metal_Air_Batteries___Performance_and_Cost_Estimation.My
 {
     /// <summary>
-    /// What the conversion from VB left calls on: My.MyProject.Forms hands out one instance of a
-    /// form, made anew once the last one was closed.
+    /// The part of VB's My namespace that the converted form still calls: My.MyProject.Forms hands
+    /// out one instance of a form, made anew once the last one was closed.
     /// </summary>
     internal static class MyProject
     {
